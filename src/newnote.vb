@@ -1,0 +1,68 @@
+Imports System.IO
+Imports System.Windows.Forms.ListViewItem
+Public Class newnote
+    Dim myCoolFile As String = Application.StartupPath & "\" & "notecontent.txt"
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
+        Dim newItem As New ListViewItem
+        newItem.Text = TextBoxX1.Text
+        newItem.SubItems.Add(TextBoxX2.Text)
+        ListViewEx1.Items.Add(newItem)
+        TextBoxX1.Clear()
+        TextBoxX2.Clear()
+        TextBoxX1.Focus()
+    End Sub
+
+    Private Sub newnote_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Rewrites the file on every close, whether by OK, Cancel or the window box, so it always
+        ' matches the list. An empty list leaves an empty file.
+        Dim Writer As New IO.StreamWriter(myCoolFile)
+        For Each info As ListViewItem In Me.ListViewEx1.Items
+            ' Each note is one line, title#description. Line breaks in the description become
+            ' spaces so a note never spans lines when reloaded.
+            Writer.WriteLine(info.Text + "#" + info.SubItems(1).Text.Replace(vbCrLf, " ").Replace(vbLf, " "))
+        Next
+        Writer.Close()
+    End Sub
+
+    Private Sub newnote_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Cleared first so reloading never duplicates notes.
+        Me.ListViewEx1.Items.Clear()
+
+        If File.Exists(myCoolFile) Then
+            For Each loadProg As String In System.IO.File.ReadAllLines(myCoolFile)
+                Dim split As String() = loadProg.Split("#")
+                ' Lines without a '#' are skipped. Only the first two '#'-separated parts are
+                ' used.
+                If split.Length > 1 Then
+                    Dim item As New ListViewItem(split(0))
+                    item.SubItems.Add(split(1))
+                    Me.ListViewEx1.Items.Add(item)
+                End If
+            Next
+        End If
+    End Sub
+
+    Private Sub ListViewEx1_ItemActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewEx1.ItemActivate
+
+    End Sub
+
+    Private Sub ListViewEx1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListViewEx1.SelectedIndexChanged
+        Me.ButtonX2.Enabled = True
+    End Sub
+
+    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
+        For Each Item As ListViewItem In Me.ListViewEx1.SelectedItems
+            Me.ListViewEx1.Items.Remove(Item)
+        Next
+    End Sub
+End Class
