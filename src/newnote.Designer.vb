@@ -82,6 +82,7 @@ Partial Class newnote
         '
         Me.ListViewEx1.Border.Class = "ListViewBorder"
         Me.ListViewEx1.Border.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.ListViewEx1.ContextMenu = Me.ContextMenu1
         Me.ListViewEx1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2})
         Me.ListViewEx1.FocusCuesEnabled = False
         Me.ListViewEx1.Font = New System.Drawing.Font("Lucida Bright", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

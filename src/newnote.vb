@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Windows.Forms.ListViewItem
 Public Class newnote
-    Dim myCoolFile As String = Application.StartupPath & "\" & "notecontent.txt"
+    Shared myCoolFile As String = Application.StartupPath & "\" & "notecontent.txt"
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
@@ -35,8 +35,15 @@ Public Class newnote
     End Sub
 
     Private Sub newnote_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        loadnotes(Me.ListViewEx1)
+    End Sub
+
+    ''' <summary>
+    ''' Fills a list with the saved notes; Options' Notes page reads them this way too.
+    ''' </summary>
+    Friend Shared Sub loadnotes(ByVal list As ListView)
         ' Cleared first so reloading never duplicates notes.
-        Me.ListViewEx1.Items.Clear()
+        list.Items.Clear()
 
         If File.Exists(myCoolFile) Then
             For Each loadProg As String In System.IO.File.ReadAllLines(myCoolFile)
@@ -46,7 +53,7 @@ Public Class newnote
                 If split.Length > 1 Then
                     Dim item As New ListViewItem(split(0))
                     item.SubItems.Add(split(1))
-                    Me.ListViewEx1.Items.Add(item)
+                    list.Items.Add(item)
                 End If
             Next
         End If
@@ -60,7 +67,7 @@ Public Class newnote
         Me.ButtonX2.Enabled = True
     End Sub
 
-    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
+    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click, MenuItem1.Click
         For Each Item As ListViewItem In Me.ListViewEx1.SelectedItems
             Me.ListViewEx1.Items.Remove(Item)
         Next

@@ -6,10 +6,13 @@ Public Class optiondia
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         ' ShowDialog returns this result to the caller.
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        My.Settings.Save()
         Me.Close()
     End Sub
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        ' The pages write to My.Settings as they change; Cancel reads the saved ones back.
+        My.Settings.Reload()
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
