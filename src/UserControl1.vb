@@ -8,6 +8,8 @@ Public Class UserControl1
         RadioButton1.Checked = Not RadioButton2.Checked
         TextBox1.Text = My.Settings.audiofilname
         NumericUpDown1.Value = My.Settings.snooze
+        ' Hooked only now, so building the box (its minimum and first value) doesn't write the setting.
+        AddHandler NumericUpDown1.ValueChanged, AddressOf NumericUpDown1_ValueChanged
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
@@ -30,7 +32,7 @@ Public Class UserControl1
         End If
     End Sub
 
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
+    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         My.Settings.snooze = NumericUpDown1.Value
     End Sub
 End Class

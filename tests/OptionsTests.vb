@@ -4,16 +4,17 @@ Public Class OptionsTests
 
     <Fact>
     Public Sub OptionsOpensOnGeneralOkKeepsAndCancelDrops()
-        settings.snooze = 5
+        settings.snooze = 4
         settings.Save()
         Dim f = Alert_me.My.MyProject.Forms
         f.optiondia.Show()
         Assert.IsType(Of general)(f.optiondia.Panel1.Controls(0))
         f.optiondia.ButtonItem1.PerformClick()
         Dim page = Assert.IsType(Of UserControl1)(f.optiondia.Panel1.Controls.Cast(Of Control).Single())
+        Assert.Equal(4D, page.NumericUpDown1.Value)
         page.NumericUpDown1.Value = 3
         f.optiondia.Cancel_Button.PerformClick()
-        Assert.Equal(5, settings.snooze)
+        Assert.Equal(4, settings.snooze)
 
         f.optiondia.Show()
         f.optiondia.ButtonItem1.PerformClick()
