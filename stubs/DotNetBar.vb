@@ -153,7 +153,7 @@ Namespace DevComponents.DotNetBar
             End Sub
         End Class
 
-        ''' <summary>A panel with its Text as a caption.</summary>
+        ''' <summary>A panel with its Text as a caption, its controls placed below the caption.</summary>
         Public Class GroupPanel
             Inherits GroupBox
             Public Property CanvasColor As Color
@@ -161,6 +161,17 @@ Namespace DevComponents.DotNetBar
             Public Property Style As New ElementStyle
             Public Property StyleMouseDown As New ElementStyle
             Public Property StyleMouseOver As New ElementStyle
+
+            Private placed As Boolean
+
+            Protected Overrides Sub OnCreateControl()
+                ' Once only: a dialog shown again creates its controls again.
+                For Each item As Control In Controls
+                    If Not placed Then item.Top += FontHeight
+                Next
+                placed = True
+                MyBase.OnCreateControl()
+            End Sub
         End Class
     End Namespace
 End Namespace
