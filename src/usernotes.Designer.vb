@@ -30,11 +30,12 @@ Partial Class usernotes
         'ListView1
         '
         Me.ListView1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2})
-        Me.ListView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ListView1.FullRowSelect = True
         Me.ListView1.GridLines = True
         Me.ListView1.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.Nonclickable
+        Me.ListView1.Location = New System.Drawing.Point(3, 3)
         Me.ListView1.Name = "ListView1"
+        Me.ListView1.Size = New System.Drawing.Size(397, 333)
         Me.ListView1.TabIndex = 0
         Me.ListView1.View = System.Windows.Forms.View.Details
         '
