@@ -30,7 +30,7 @@ Public Class AlarmTests
         Alert_me.My.MySettings.Default.audiofilname = ""
         Dim f = Alert_me.My.MyProject.Forms
         f.newalarm.Show()
-        Dim ring As Date = Now.AddMinutes(1)
+        Dim ring As Date = Now.AddSeconds(62)
         f.newalarm.nmHour.Value = CDec(ring.ToString("hh"))
         f.newalarm.nmMin.Value = ring.Minute
         f.newalarm.ButtonX1.PerformClick()
