@@ -15,9 +15,11 @@ Public Class alarmpop
     End Sub
 
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
-        ' Snooze moves the alarm minute forward while newalarm's timer keeps checking, so 7:30
-        ' with a snooze of 5 rings again at 7:35.
-        newalarm.nmMin.Value += My.Settings.snooze
+        ' Snooze moves the alarm time forward while newalarm's timer keeps checking, so 7:30
+        ' with a snooze of 5 rings again at 7:35, and 12:58 at 1:03.
+        Dim minutes As Integer = newalarm.nmMin.Value + My.Settings.snooze
+        newalarm.nmHour.Value = (newalarm.nmHour.Value + minutes \ 60 - 1) Mod 12 + 1
+        newalarm.nmMin.Value = minutes Mod 60
         Me.Close()
     End Sub
 

@@ -37,6 +37,8 @@ Partial Class newalarm
         '
         Me.nmHour.Font = New System.Drawing.Font("Lucida Bright", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nmHour.Location = New System.Drawing.Point(99, 55)
+        Me.nmHour.Maximum = New Decimal(New Integer() {12, 0, 0, 0})
+        Me.nmHour.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nmHour.Name = "nmHour"
         Me.nmHour.Size = New System.Drawing.Size(57, 45)
         Me.nmHour.TabIndex = 0
@@ -46,6 +48,7 @@ Partial Class newalarm
         '
         Me.nmMin.Font = New System.Drawing.Font("Lucida Bright", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nmMin.Location = New System.Drawing.Point(162, 55)
+        Me.nmMin.Maximum = New Decimal(New Integer() {59, 0, 0, 0})
         Me.nmMin.Name = "nmMin"
         Me.nmMin.Size = New System.Drawing.Size(57, 45)
         Me.nmMin.TabIndex = 1

@@ -16,6 +16,8 @@ Public Class AlarmTests
         f.newalarm.Show()
         Assert.Equal(CDec(Now.ToString("hh")), f.newalarm.nmHour.Value)
         Assert.Equal(CDec(Now.Minute), f.newalarm.nmMin.Value)
+        f.newalarm.nmHour.Text = "15"
+        Assert.Equal(12D, f.newalarm.nmHour.Value)
         f.newalarm.ButtonX1.PerformClick()
         Assert.True(f.newalarm.Timer1.Enabled)
         Assert.NotNull(f.Form1.PictureBox2.Image)
@@ -69,6 +71,11 @@ Public Class AlarmTests
         f.alarmpop.ButtonX1.PerformClick()
         Assert.Equal(32D, f.newalarm.nmMin.Value)
         Assert.False(f.alarmpop.Visible)
+        f.newalarm.nmHour.Value = 12
+        f.newalarm.nmMin.Value = 59
+        f.alarmpop.Show()
+        f.alarmpop.ButtonX1.PerformClick()
+        Assert.Equal({1D, 1D}, {f.newalarm.nmHour.Value, f.newalarm.nmMin.Value})
         f.newalarm.Close()
     End Sub
 End Class
