@@ -27,9 +27,9 @@ Public Class newnote
         ' matches the list. An empty list leaves an empty file.
         Dim Writer As New IO.StreamWriter(myCoolFile)
         For Each info As ListViewItem In Me.ListViewEx1.Items
-            ' Each note is one line, title#description. Line breaks in the description become
-            ' spaces so a note never spans lines when reloaded.
-            Writer.WriteLine(info.Text + "#" + info.SubItems(1).Text.Replace(vbCrLf, " ").Replace(vbLf, " "))
+            ' Each note is one line, title#description; a '#' in the title is written as %23 (and
+            ' '%' as %25). Line breaks in the description become spaces so a note never spans lines.
+            Writer.WriteLine(info.Text.Replace("%", "%25").Replace("#", "%23") + "#" + info.SubItems(1).Text.Replace(vbCrLf, " ").Replace(vbLf, " "))
         Next
         Writer.Close()
     End Sub
@@ -47,11 +47,11 @@ Public Class newnote
 
         If File.Exists(myCoolFile) Then
             For Each loadProg As String In System.IO.File.ReadAllLines(myCoolFile)
-                Dim split As String() = loadProg.Split("#")
-                ' Lines without a '#' are skipped. Only the first two '#'-separated parts are
-                ' used.
+                Dim split As String() = loadProg.Split(New Char() {"#"c}, 2)
+                ' Lines without a '#' are skipped. The first '#' ends the title; the
+                ' description is the rest of the line.
                 If split.Length > 1 Then
-                    Dim item As New ListViewItem(split(0))
+                    Dim item As New ListViewItem(split(0).Replace("%23", "#").Replace("%25", "%"))
                     item.SubItems.Add(split(1))
                     list.Items.Add(item)
                 End If

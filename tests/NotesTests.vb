@@ -10,18 +10,20 @@ Public Class NotesTests
         f.newnote.TextBoxX1.Text = "Milk"
         f.newnote.TextBoxX2.Text = "two" & vbCrLf & "litres"
         f.newnote.ButtonX1.PerformClick()
-        f.newnote.TextBoxX1.Text = "Call"
+        f.newnote.TextBoxX1.Text = "Call #5"
+        f.newnote.TextBoxX2.Text = "ask for #2"
         f.newnote.ButtonX1.PerformClick()
         f.newnote.Close()
-        Assert.Equal({"Milk#two litres", "Call#"}, IO.File.ReadAllLines(file))
+        Assert.Equal({"Milk#two litres", "Call %235#ask for #2"}, IO.File.ReadAllLines(file))
 
         f.newnote.Show()
         Dim list = f.newnote.ListViewEx1
         Assert.Equal(2, list.Items.Count)
+        Assert.Equal({"Call #5", "ask for #2"}, {list.Items(1).Text, list.Items(1).SubItems(1).Text})
         Assert.Same(f.newnote.ContextMenu1, list.ContextMenu)
         list.Items(0).Selected = True
         f.newnote.MenuItem1.PerformClick()
-        Assert.Equal("Call", list.Items(0).Text)
+        Assert.Equal("Call #5", list.Items(0).Text)
         list.Items(0).Selected = True
         f.newnote.ButtonX2.PerformClick()
         f.newnote.Close()
