@@ -13,6 +13,7 @@ Public Class OptionsTests
         Dim page = Assert.IsType(Of UserControl1)(f.optiondia.Panel1.Controls.Cast(Of Control).Single())
         Assert.Equal(4D, page.NumericUpDown1.Value)
         page.NumericUpDown1.Value = 3
+        Assert.True(f.optiondia.ClientRectangle.Contains(f.optiondia.Cancel_Button.Bounds))
         f.optiondia.Cancel_Button.PerformClick()
         Assert.Equal(4, settings.snooze)
 
