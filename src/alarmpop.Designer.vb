@@ -103,7 +103,7 @@ Partial Class alarmpop
         Me.BackgroundImage = My.Resources.Resources.bell
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
         Me.CancelButton = Me.Cancel_Button
-        Me.ClientSize = New System.Drawing.Size(250, 228)
+        Me.ClientSize = New System.Drawing.Size(250, 292)
         Me.Controls.Add(Me.AxWindowsMediaPlayer1)
         Me.Controls.Add(Me.ButtonX1)
         Me.Controls.Add(Me.TableLayoutPanel1)
