@@ -21,6 +21,7 @@ Public Class optiondia
         Dim alarm As New UserControl1
         ' Clearing first keeps exactly one page in Panel1; each click builds a new page, so
         ' nothing from the previously shown page carries over.
+        If Panel1.Controls.Count > 0 Then Panel1.Controls(0).Dispose()
         Panel1.Controls.Clear()
         Panel1.Controls.Add(alarm)
     End Sub
@@ -28,6 +29,7 @@ Public Class optiondia
     Private Sub ButtonItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem5.Click
         Dim note As New usernotes
 
+        If Panel1.Controls.Count > 0 Then Panel1.Controls(0).Dispose()
         Panel1.Controls.Clear()
         Panel1.Controls.Add(note)
 
@@ -38,12 +40,14 @@ Public Class optiondia
     ''' </summary>
     Private Sub optiondia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim gen As New general
+        If Panel1.Controls.Count > 0 Then Panel1.Controls(0).Dispose()
         Panel1.Controls.Clear()
         Panel1.Controls.Add(gen)
     End Sub
 
     Private Sub ButtonItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem2.Click
         Dim gen As New general
+        If Panel1.Controls.Count > 0 Then Panel1.Controls(0).Dispose()
         Panel1.Controls.Clear()
         Panel1.Controls.Add(gen)
     End Sub
