@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Windows.Forms.ListViewItem
 Public Class newnote
-    Shared myCoolFile As String = Application.StartupPath & "\" & "notecontent.txt"
+    Shared notesFile As String = Application.StartupPath & "\" & "notecontent.txt"
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
@@ -25,7 +25,7 @@ Public Class newnote
     Private Sub newnote_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Rewrites the file on every close, whether by OK, Cancel or the window box, so it always
         ' matches the list. An empty list leaves an empty file.
-        Dim Writer As New IO.StreamWriter(myCoolFile)
+        Dim Writer As New IO.StreamWriter(notesFile)
         For Each info As ListViewItem In Me.ListViewEx1.Items
             ' Each note is one line, title#description; a '#' in the title is written as %23 (and
             ' '%' as %25). Line breaks in the description become spaces so a note never spans lines.
@@ -45,9 +45,9 @@ Public Class newnote
         ' Cleared first so reloading never duplicates notes.
         list.Items.Clear()
 
-        If File.Exists(myCoolFile) Then
-            For Each loadProg As String In System.IO.File.ReadAllLines(myCoolFile)
-                Dim split As String() = loadProg.Split(New Char() {"#"c}, 2)
+        If File.Exists(notesFile) Then
+            For Each line As String In System.IO.File.ReadAllLines(notesFile)
+                Dim split As String() = line.Split(New Char() {"#"c}, 2)
                 ' Lines without a '#' are skipped. The first '#' ends the title; the
                 ' description is the rest of the line.
                 If split.Length > 1 Then
