@@ -1,4 +1,4 @@
-''' <summary>Jobs 1-4: start, set an alarm, the alarm rings, snooze.</summary>
+''' <summary>Start, set an alarm, the alarm rings, snooze.</summary>
 Public Class AlarmTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>Jobs 5 and 9: Notes kept in notecontent.txt, and Options' Notes page.</summary>
+''' <summary>Notes kept in notecontent.txt, and Options' Notes page.</summary>
 Public Class NotesTests
     Private ReadOnly file As String = IO.Path.Combine(Application.StartupPath, "notecontent.txt")
 

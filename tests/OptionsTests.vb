@@ -1,4 +1,4 @@
-''' <summary>Jobs 6-8: the Options dialog, its Alarm and General pages, and the main window.</summary>
+''' <summary>The Options dialog, its Alarm and General pages, and the main window.</summary>
 Public Class OptionsTests
     Private ReadOnly settings As Alert_me.My.MySettings = Alert_me.My.MySettings.Default
 
